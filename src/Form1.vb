@@ -34,7 +34,10 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
-
+        ' Mono leaves the empty, zero-width Label2 on top and stacks the controls added after it
+        ' above the rest, hiding the coin number, the XP bar and the challenges; sent to the back,
+        ' the others keep the designer's order.
+        Label2.SendToBack()
     End Sub
 
     ''constantly updates
