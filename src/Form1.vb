@@ -22,10 +22,8 @@ Public Class Form1
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         rc += 1 + num_doldo
         score += 2 + (num_doldo * 2)
-        ' A click below the cap can overshoot it by num_doldo, e.g. 220 plus 3 doldos gives 224.
-        ' Only the next click clamps it back to 221.
         If xp < 221 Then
-            xp += 1 + num_doldo 'max xp = 221
+            xp = Math.Min(xp + 1 + num_doldo, 221) 'max xp = 221
         ElseIf xp > 221 Then
             xp = 221
         End If
