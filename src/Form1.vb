@@ -63,7 +63,7 @@ Public Class Form1
         time += 1
         If num_fukker > 0 Then
             rc += num_fukker * num_doldo
-            xp -= num_fukker
+            xp = Math.Max(xp - num_fukker, 0) 'min xp = 0
         End If
         If num_rekter > 0 Then
             rc += num_rekter * (num_raeper + 3)

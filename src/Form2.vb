@@ -3,6 +3,11 @@
 ''' instance, so a purchase takes effect in the running game at once.
 ''' </summary>
 Public Class Form2
+    Private Sub Form2_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ' AIDS CURE, REKTRON and PEACE lie below the 709-high client area; scrolling reaches them.
+        AutoScroll = True
+    End Sub
+
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
 
     End Sub

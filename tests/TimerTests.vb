@@ -28,6 +28,9 @@ Public Class TimerTests
         Assert.Equal(8, Raep.Form1.xp)
         Raise(main.Timer1, "Tick")
         Assert.Equal("2", main.lbl_score.Text)
+
+        Raise(main.Timer3, "Tick", 5)
+        Assert.Equal(0, Raep.Form1.xp)
     End Sub
 
     <Fact>
